@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Namespace Enumerados
 ''' <summary>
 ''' Table of sub-menus, one member per row. Each member's Parametros gives its Cod, display Name,
